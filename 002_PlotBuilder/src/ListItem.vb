@@ -1,0 +1,44 @@
+''' <summary>
+''' Holds an ID, a name and a checked flag. The properties add no checks, so any value is stored as
+''' given.
+''' </summary>
+Public Class ListItem
+    Public Property ID() As Integer
+        Get
+            Return intID
+        End Get
+        Set(ByVal Value As Integer)
+            intID = Value
+        End Set
+    End Property
+
+    Public Property Name() As String
+        Get
+            Return strName
+        End Get
+        Set(ByVal Value As String)
+            strName = Value
+        End Set
+    End Property
+
+    Public Property [Checked]() As Boolean
+        Get
+            Return blnChecked
+        End Get
+        Set(ByVal Value As Boolean)
+            blnChecked = Value
+        End Set
+    End Property
+
+
+#Region "Dynamic Field"
+
+    ''' <summary>
+    ''' Friend lets code in this assembly write these directly, bypassing the properties.
+    ''' </summary>
+    Friend intID As Integer
+    Friend strName As String
+    Friend blnChecked As Boolean
+
+#End Region
+End Class

@@ -1,0 +1,3 @@
+Partial Class formChoose
+
+End Class

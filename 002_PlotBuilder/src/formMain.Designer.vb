@@ -1,0 +1,83 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class formMain
+    Inherits DevComponents.DotNetBar.Office2007RibbonForm
+
+    Friend WithEvents ctxBtnOpenChapter As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ctxBtnDeleteSubplot As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ctxBtnDeleteChapter As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ctxBtnOpenSubplot As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ExcitementSubplotContext As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ExcitementChapterContext As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnAbout As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnDeactivate As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnHelp As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents TextControl1 As TXTextControl.TextControl
+    Friend WithEvents btnPrintAll As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnCheckUpdate As DevComponents.DotNetBar.ButtonItem
+    Public WithEvents newLabel As PlotBuilder.LabelXResizable
+    Public WithEvents newPicBox As PlotBuilder.myPictureBox
+    Public WithEvents dynamicLabel As PlotBuilder.LabelXResizable
+    Friend Components As System.ComponentModel.IContainer
+    Friend WithEvents RapidSpellDialog1 As Keyoti.RapidSpell.RapidSpellDialog
+    Friend WithEvents timerAutoSave As System.Windows.Forms.Timer
+    Friend WithEvents HelpProvider1 As System.Windows.Forms.HelpProvider
+    Public WithEvents dynamicPicBox As PlotBuilder.PictureBoxEx
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnReportBug As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSaveAs As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnQuickSave As DevComponents.DotNetBar.ButtonItem
+    Public WithEvents SubPlotsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents btnNote As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnCharacter As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSubplot As DevComponents.DotNetBar.ButtonItem
+    Public WithEvents PlotData As PlotBuilder.plotData
+    Public WithEvents PlotBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PanelExTreeView As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Public WithEvents NotesBindingSource As System.Windows.Forms.BindingSource
+    Public WithEvents CharactersBindingSource As System.Windows.Forms.BindingSource
+    Public WithEvents ChaptersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents btnChapter As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ItemContainer2 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ItemContainer3 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents btnNew As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonControl1 As DevComponents.DotNetBar.RibbonControl
+    Friend WithEvents Office2007StartButton1 As DevComponents.DotNetBar.Office2007StartButton
+    Friend WithEvents ItemContainer1 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents btnOpen As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem12 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem13 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPlot As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSave As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnClose As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ItemContainer5 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents formMainContextMenu As DevComponents.DotNetBar.ContextMenuBar
+    Friend WithEvents btnSortChaptersBackwards As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents subplotsContext As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnNewFolderSubplots As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents chaptersContext As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnNewFolderChapter As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSortChapters As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSortSubplots As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnDeleteNote As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnDeleteSubplot As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnHelpAbout As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSortSubplotsBackwards As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnDeleteChapter As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnDeleteCharacter As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents PlotSettingsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents btnSortCharBackwards As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSortNoteBackwards As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ImageList As System.Windows.Forms.ImageList
+    Friend WithEvents characterContext As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSortChar As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSortNotes As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnNewFolderChar As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnManuscript As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ManuscriptBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents notesContext As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnNewFolderNote As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents TreeView As PlotBuilder.CustomTreeView
+    Friend WithEvents lblTitle As DevComponents.DotNetBar.LabelX
+
+End Class
