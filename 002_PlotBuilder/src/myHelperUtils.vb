@@ -46,4 +46,10 @@ Public Class nodeSorter
     ''' The brackets only escape the keyword; this is the plain String type.
     ''' </summary>
     Friend sortProperty As [String]
+
+    Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements IComparer.Compare
+        Dim tx As TreeNode = CType(x, TreeNode)
+        Dim ty As TreeNode = CType(y, TreeNode)
+        Return Comparer.Default.Compare(CallByName(tx, sortProperty, CallType.Get), CallByName(ty, sortProperty, CallType.Get))
+    End Function
 End Class
