@@ -5,17 +5,19 @@ Imports System.Threading
 Imports PBDotCom
 Imports PBDotCom.PlotBuilderWeb
 
-' Tests.dll.config points PBDotCom at the stand-in service on this port of localhost.
+' Tests.dll.config points PBDotCom at the stand-in service on a port of localhost.
 Public Class UpgradeCheckTests
 
-    Private Const Port As String = "18081"
+    Private Shared ReadOnly Port As Integer
     Private Const AddressSetting As String = "PBDotCom_PlotBuilderWeb_Plot_x0020_Builder_x0020_Upgrade_x0020_Check"
 
     ' Mono's settings provider reads only the entry assembly's .config, and a test domain has no entry
     ' assembly: hand PBDotCom's settings the address from this project's own .config.
     Shared Sub New()
         Dim section As ClientSettingsSection = ConfigurationManager.GetSection("applicationSettings/PBDotCom.My.MySettings")
-        PBDotCom.My.MySettings.Default(AddressSetting) = section.Settings.Get(AddressSetting).Value.ValueXml.InnerText
+        Dim address As String = section.Settings.Get(AddressSetting).Value.ValueXml.InnerText
+        PBDotCom.My.MySettings.Default(AddressSetting) = address
+        Port = New Uri(address).Port
     End Sub
 
     Private Shared Function StartService(version As String, message As String) As Process
