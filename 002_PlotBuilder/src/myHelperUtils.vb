@@ -15,7 +15,7 @@ Public Class helperUtils
     'lpbitblt in VB is neat, but it leaves artifacts behind (even after zorder refresh/redraw)
     Private Declare Function BitBlt Lib "gdi32.dll" (ByVal hdcDest As IntPtr, ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, _
             ByVal nHeight As Integer, ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, ByVal nYSrc As Integer, _
-            ByVal dwRop As Integer) As Long
+            ByVal dwRop As Integer) As Boolean
 
 
 End Class
