@@ -35,7 +35,8 @@ Public Class ScreensTests
         Using program As Process = Process.Start(New ProcessStartInfo("mono", $"""{exe}""") With {.UseShellExecute = False, .RedirectStandardError = True})
             Assert.False(program.WaitForExit(4000))
             program.Kill()
-            Assert.Equal("", program.StandardError.ReadToEnd())
+            ' Mono's X11 driver notes an X input method setting (XMODIFIERS, locale) that it can't use: that is the machine's, not an error.
+            Assert.Equal("", program.StandardError.ReadToEnd().Replace("Could not set X locale modifiers" & vbLf, ""))
         End Using
     End Sub
 
