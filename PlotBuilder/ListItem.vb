@@ -21,7 +21,7 @@ Public Class ListItem
         End Set
     End Property
 
-    Public Property [Checked]() As Boolean
+    Public Property Checked() As Boolean
         Get
             Return blnChecked
         End Get

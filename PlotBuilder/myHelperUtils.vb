@@ -42,10 +42,7 @@ End Class
 Public Class nodeSorter
     Implements IComparer
     Friend oTreeNode As TreeNode
-    ''' <summary>
-    ''' The brackets only escape the keyword; this is the plain String type.
-    ''' </summary>
-    Friend sortProperty As [String]
+    Friend sortProperty As String
 
     Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements IComparer.Compare
         Dim tx As TreeNode = CType(x, TreeNode)
