@@ -1,6 +1,5 @@
 ''' <summary>
-''' Holds an ID, a name and a checked flag. The properties add no checks, so any value is stored as
-''' given.
+''' Holds an ID, a name and a checked flag.
 ''' </summary>
 Public Class ListItem
     Public Property ID() As Integer
@@ -33,9 +32,6 @@ Public Class ListItem
 
 #Region "Dynamic Field"
 
-    ''' <summary>
-    ''' Friend lets code in this assembly write these directly, bypassing the properties.
-    ''' </summary>
     Friend intID As Integer
     Friend strName As String
     Friend blnChecked As Boolean

@@ -1,15 +1,9 @@
 Public Class ManuscriptUtils
     Public currentNovelElement As String
-    ''' <summary>
-    ''' Three Boolean fields in one declaration, all False until set.
-    ''' </summary>
     Public useCapitals, ignoreNextSpace, firstTimeSpace As Boolean
     Public currentScreenplayElement As String
     Public myTitlePageButton As DevComponents.DotNetBar.ButtonX
 
-    ''' <summary>
-    ''' Three String fields, each Nothing until assigned.
-    ''' </summary>
     Friend scenario, Language, currentparagraphtext As String
 
     Friend inputconnect As Boolean
@@ -23,9 +17,6 @@ Public Class ManuscriptUtils
     Public WithEvents myScreenplayElement As DevComponents.DotNetBar.ComboBoxItem
 
 
-    ''' <summary>
-    ''' WithEvents moves any Handles-bound handlers to whichever control is assigned here.
-    ''' </summary>
     Public WithEvents myTextControl As TXTextControl.TextControl
 
 
@@ -34,9 +25,6 @@ Public Class ManuscriptUtils
 
     Friend LastPosY, LastHeight As Integer
 
-    ''' <summary>
-    ''' All three are Integers and start at 0.
-    ''' </summary>
     Friend myselected_start, myselected_length, myselected_length_orig As Integer
     Friend PBposition As Point
 End Class

@@ -1,6 +1,3 @@
-''' <summary>
-''' The designer part of this partial class supplies the Form base and labels.
-''' </summary>
 Public NotInheritable Class SplashScreen
 
 End Class

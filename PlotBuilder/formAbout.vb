@@ -1,6 +1,3 @@
-''' <summary>
-''' Controls live in the designer partial; this part adds no behaviour.
-''' </summary>
 Public Class formAbout
 
 

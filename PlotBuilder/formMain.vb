@@ -44,9 +44,6 @@ Partial Public Class formMain
 
     Public showManuscriptButton As Boolean
 
-    ''' <summary>
-    ''' Starts False, as Boolean fields default to False.
-    ''' </summary>
     Public runFormStateLoadOnce As Boolean
 
     Friend stateCounter As Integer

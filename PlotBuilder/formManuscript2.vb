@@ -6,9 +6,6 @@ Imports DevComponents.DotNetBar
 
 Partial Public Class formManuscript2
 
-    ''' <summary>
-    ''' These Boolean flags all begin False.
-    ''' </summary>
     Public allDoneLoading As Boolean
     Public alreadyActivated As Boolean
     Public firstTimeSetup As Boolean

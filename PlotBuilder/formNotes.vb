@@ -1,7 +1,3 @@
-''' <summary>
-''' Joined with the designer part, so this form inherits Office2007RibbonForm; every Boolean flag
-''' below starts False.
-''' </summary>
 Public Class formNotes
     'Universal variables
     Public deletedRecord As Boolean

@@ -1,10 +1,6 @@
 Imports System.Drawing.Imaging
 Imports System.Drawing.Printing
 Public Class formPrint
-    ''' <summary>
-    ''' WithEvents makes Handles clauses follow whichever PrintDocument is assigned here; Nothing
-    ''' until then.
-    ''' </summary>
     Friend WithEvents printDoc As Printing.PrintDocument
     Friend PrintPreviewDialog1 As PrintPreviewDialog
     Friend PrintDialog1 As PrintDialog

@@ -6,10 +6,6 @@ Partial Public Class formSubPlot
 
     Public ignoreCloseDialogs As Boolean
     Public isNewSubplot As Boolean
-    ''' <summary>
-    ''' Stays Nothing until a row is assigned, so reading its fields before that throws a
-    ''' NullReferenceException.
-    ''' </summary>
     Public currentRow As DataRow
     Public alreadyActivated As Boolean
     Public hasChanged As Boolean

@@ -23,9 +23,6 @@ End Class
 'this was originally going to use to drag and drop images from object to object, but need another way.
 Public Class myPictureBox
     Inherits PictureBox
-    ''' <summary>
-    ''' Nothing until assigned; this class holds the reference but never disposes it.
-    ''' </summary>
     Public customReference As PictureBoxEx
 End Class
 
@@ -35,10 +32,6 @@ Public Class myLabelX
     Public CustomReference As PictureBoxEx
 End Class
 
-''' <summary>
-''' Implements the non-generic IComparer, so its Compare gets Object arguments that must be cast
-''' before TreeNode members can be read.
-''' </summary>
 Public Class nodeSorter
     Implements IComparer
     Friend oTreeNode As TreeNode

@@ -14,7 +14,6 @@ Public Class printForm
 
     Public WriteOnly Property Form() As DevComponents.DotNetBar.PanelEx
         Set(ByVal value As DevComponents.DotNetBar.PanelEx)
-            ' Stores the reference to the panel, not a copy of it.
             formPanel = value
         End Set
     End Property

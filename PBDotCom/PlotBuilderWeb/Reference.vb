@@ -80,8 +80,6 @@ Namespace PlotBuilderWeb
         '''<remarks/>
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://upgrade-service.example/upgrade/GetCurrentVersion", RequestNamespace:="http://upgrade-service.example/upgrade/", ResponseNamespace:="http://upgrade-service.example/upgrade/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetCurrentVersion() As String
-            ' The operation takes no arguments. The single return value arrives as element 0 and
-            ' is cast to String.
             Dim results() As Object = Me.Invoke("GetCurrentVersion", New Object(-1) {})
             Return CType(results(0),String)
         End Function
@@ -93,8 +91,6 @@ Namespace PlotBuilderWeb
         
         '''<remarks/>
         Public Overloads Sub GetCurrentVersionAsync(ByVal userState As Object)
-            ' The callback delegate is created on first use and reused by every later async call
-            ' on this instance.
             If (Me.GetCurrentVersionOperationCompleted Is Nothing) Then
                 Me.GetCurrentVersionOperationCompleted = AddressOf Me.OnGetCurrentVersionOperationCompleted
             End If
